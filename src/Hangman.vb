@@ -102,6 +102,7 @@ Public Class Hangman
         wordbank(18) = "MONSTER KID"
         wordbank(19) = "ONIONSAN"
         wordbank(20) = "HEATS FLAMESMAN"
+        wordbank(21) = "GERSON"
         wordbank(22) = "DUMMY"
         wordbank(23) = "FROGGIT"
         wordbank(24) = "WHIMSUN"

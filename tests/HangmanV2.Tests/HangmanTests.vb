@@ -154,6 +154,15 @@ Public Class HangmanTests
     End Sub
 
     <Fact>
+    Public Sub EveryWordFitsTheBoxesAndLetterImages()
+        OpenGame()
+        Dim bank As String() = Field("wordbank")
+        For i = 1 To 66
+            Assert.Matches("^[A-Z ]{1,30}$", bank(i))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub CustomFontBuildsTheRequestedFontFromTheEmbeddedOne()
         Dim font = CustomFont.GetInstance(14, FontStyle.Bold)
         Assert.Equal(14, font.Size)
