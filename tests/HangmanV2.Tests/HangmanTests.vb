@@ -51,6 +51,12 @@ Public Class HangmanTests
         Return "ABCDEFGHIJKLMNOPQRSTUVWXYZ".Where(Function(c) Not Word().Contains(c)).Take(7).ToList()
     End Function
 
+    Private Sub LoseTheRound()
+        For Each letter In Misses()
+            Press("UTPictureBox" & letter)
+        Next
+    End Sub
+
     Private Sub AssertRoundOver()
         Assert.Equal(0, LettersShown())
         Assert.True(Box("UTPictureboxStart").Visible)
@@ -63,7 +69,7 @@ Public Class HangmanTests
         AddHandler check.Tick, Sub()
                                    game = Application.OpenForms.OfType(Of Hangman).SingleOrDefault()
                                    If game Is Nothing Then Return
-                                   check.Stop()
+                                   check.Dispose()
                                    startShown = Box("UTPictureboxStart").Visible
                                    letters = LettersShown()
                                    game.Close()
@@ -90,7 +96,11 @@ Public Class HangmanTests
     Public Sub AHitFillsEveryPlaceOfTheLetterAndAMissMovesTheGallows()
         OpenGame()
         Press("UTPictureboxStart")
-        Dim hit = Word()(0)
+        Do While Word().Replace(" ", "").Distinct().Count() = Word().Replace(" ", "").Length
+            LoseTheRound()
+            Press("UTPictureboxStart")
+        Loop
+        Dim hit = Word().First(Function(c) c <> " "c AndAlso Word().Count(Function(d) d = c) > 1)
         Press("UTPictureBox" & hit)
         Assert.False(Box("UTPictureBox" & hit).Visible)
         Assert.Equal(0, Stage())
@@ -142,9 +152,7 @@ Public Class HangmanTests
         For round = 1 To 66
             Press("UTPictureboxStart")
             Assert.True(drawn.Add(Field("wordnumber")))
-            For Each letter In Misses()
-                Press("UTPictureBox" & letter)
-            Next
+            LoseTheRound()
         Next
         Assert.Equal(66, messages)
         Press("UTPictureboxStart")
