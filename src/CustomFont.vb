@@ -14,12 +14,12 @@ Module CustomFont
         Try
             _pfc = New System.Drawing.Text.PrivateFontCollection
             ' AddMemoryFont needs an unmanaged pointer, so the resource bytes are copied into a
-            ' block of the same length.
+            ' block of the same length. The collection reads the font from that block for as long
+            ' as it lives, so the block is not freed.
             Dim fontMemPointer As IntPtr = System.Runtime.InteropServices.Marshal.AllocCoTaskMem(My.Resources._8bitoperator_jve.Length)
             System.Runtime.InteropServices.Marshal.Copy(My.Resources._8bitoperator_jve, 0, fontMemPointer, My.Resources._8bitoperator_jve.Length)
 
             _pfc.AddMemoryFont(fontMemPointer, My.Resources._8bitoperator_jve.Length)
-            System.Runtime.InteropServices.Marshal.FreeCoTaskMem(fontMemPointer)
         Catch ex As Exception
         End Try
     End Sub
