@@ -215,7 +215,7 @@ Public Class Hangman
         usedword(65) = False
         usedword(66) = False
 
-    End Sub 'Work
+    End Sub
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' fillarray has to run first, because resetgame works through the buttons array.
@@ -223,7 +223,7 @@ Public Class Hangman
         resetgame()
 
 
-    End Sub 'Work
+    End Sub
     Private Sub UTPictureBoxA_Click(sender As Object, e As EventArgs) Handles UTPictureBoxA.Click, UTPictureBoxB.Click, UTPictureBoxC.Click, UTPictureBoxD.Click, UTPictureBoxE.Click, UTPictureBoxF.Click, UTPictureBoxG.Click, UTPictureBoxH.Click, UTPictureBoxI.Click, UTPictureBoxJ.Click, UTPictureBoxK.Click, UTPictureBoxL.Click, UTPictureBoxM.Click, UTPictureBoxN.Click, _
             UTPictureBoxV.Click, UTPictureBoxX.Click, UTPictureBoxZ.Click, UTPictureBoxS.Click, UTPictureBoxR.Click, UTPictureBoxT.Click, UTPictureBoxY.Click, UTPictureBoxU.Click, UTPictureBoxO.Click, UTPictureBoxP.Click, UTPictureBoxW.Click, UTPictureBoxQ.Click
         Dim senderPictureBox As PictureBox = DirectCast(sender, PictureBox) 'Stores the sender button
@@ -257,7 +257,7 @@ Public Class Hangman
         ' This has to run after the word is picked and after initialise has zeroed correctletters,
         ' since it adds the spaces to that count.
         lettercheck(" ") 'Sends the space so spaces in the word are shown and counted
-    End Sub 'Work
+    End Sub
     Private Sub UTPictureboxStart_Click(sender As Object, e As EventArgs) Handles UTPictureboxStart.Click
         ' The order matters here. initialise hides every box, so it has to come before wordselect
         ' shows the boxes for the new word.
@@ -266,7 +266,7 @@ Public Class Hangman
         wordselect()
         picturereset()
 
-    End Sub 'Work
+    End Sub
     Private Sub picturereset()
         For i = 1 To 7
             picture(i).Visible = False
@@ -275,7 +275,7 @@ Public Class Hangman
         picture(0).Visible = True
         UTpicturebox9.Visible = False 'This line makes the game playable. Problem: Im using pictureboxes instead of one, this will make window wasted but will allow me to do animations (Or for now etc that may need to work with pictures of various sizes). Problem 2: Using a seperate picture box for the victory picture is lazy but hey 32 hours until deadline
 
-    End Sub 'Pictures not used different picture enable etc
+    End Sub
     Private Sub pictureupdate()
         failcount = failcount + 1 'Adds new lost step
         If (failcount >= 1) Then
@@ -290,7 +290,7 @@ Public Class Hangman
             MsgBox("You Lost")
             resetgame()
         End If
-    End Sub 'Pictures
+    End Sub
     Private Sub lettercheck(ByVal letter As Char)
         Dim lettermatch As Boolean = False
         Dim wordlen As Integer
@@ -321,7 +321,7 @@ Public Class Hangman
         If lettermatch = False Then
             pictureupdate()
         End If
-    End Sub 'Work
+    End Sub
     Private Sub initialise()
         For i = 1 To 30
             boxes(i).Image = My.Resources.__ 'Resets all the boxes to default and invisible
@@ -330,7 +330,7 @@ Public Class Hangman
         failcount = 0 'Zeros gamestate variables and different numbers
         correctletters = 0
         wordnumber = 0
-    End Sub 'Work
+    End Sub
     Private Sub resetgame()
         ' The boxes and gallows are left as they are, so the finished word and picture stay on
         ' screen until the next Start.
@@ -341,7 +341,7 @@ Public Class Hangman
         UTPictureboxStart.Enabled = True 'Enables start button
         UTPictureboxStart.Visible = True
 
-    End Sub 'Work
+    End Sub
     Private Sub startgame()
         UTPictureboxStart.Enabled = False 'Makes start button unpressable
         UTPictureboxStart.Visible = False
@@ -349,7 +349,7 @@ Public Class Hangman
             buttons(i).Enabled = True
             buttons(i).Visible = True
         Next
-    End Sub 'Work
+    End Sub
     Private Sub repeatcheck()
         ' usedcounter only goes up on a fresh index, so it reaches 66 only after every index from
         ' 1 to 66 has been drawn once. The flags are cleared before the current draw is checked.
@@ -367,5 +367,5 @@ Public Class Hangman
             usedcounter = usedcounter + 1
             skip = False
         End If
-    End Sub 'Work
+    End Sub
 End Class
