@@ -216,7 +216,7 @@ Public Class Hangman
         usedword(66) = False
 
     End Sub
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Hangman_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' fillarray has to run first, because resetgame works through the buttons array.
         fillarray()
